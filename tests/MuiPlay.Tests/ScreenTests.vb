@@ -1,0 +1,99 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' Each screen reached through the main window's menu, as a user reaches it.
+''' </summary>
+Public Class ScreenTests
+
+    Private Shared ReadOnly Property Forms As Global.MuiPlay.My.MyProject.MyForms
+        Get
+            Return Global.MuiPlay.My.MyProject.Forms
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub Start_OpensMainWindowAndSavesSettingsWhenItCloses()
+        UiThread.Run(Sub()
+                         Dim settings = Global.MuiPlay.My.MySettings.Default
+                         settings.LastVolume = 7UI
+                         settings.Save()
+                         settings.LastVolume = 42UI
+                         Dim caption As String = Nothing
+                         UiThread.Later(Sub()
+                                            caption = Forms.frmMain.Text
+                                            Forms.frmMain.Close()
+                                        End Sub)
+                         Global.MuiPlay.My.MyProject.Application.Run(New String() {})
+
+                         Assert.Equal("OneClick Player", caption)
+                         settings.Reload()
+                         Assert.Equal(42UI, settings.LastVolume)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Help_ShowsKeyListAndSchliessenHidesIt()
+        UiThread.Run(Sub()
+                         Forms.frmMain.mnuHelp.PerformClick()
+                         Assert.True(Forms.frmHelp.Visible)
+                         Assert.Contains("F        Vollbildmodus ein/aus", Forms.frmHelp.lblHelp.Text)
+
+                         Forms.frmHelp.cmdClose.PerformClick()
+                         Assert.False(Forms.frmHelp.Visible)
+                         Forms.frmMain.mnuHelp.PerformClick()
+                         Assert.True(Forms.frmHelp.Visible)
+                         Forms.frmHelp.cmdClose.PerformClick()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsInformationAndSchliessenHidesIt()
+        UiThread.Run(Sub()
+                         Forms.frmMain.mnuAbout.PerformClick()
+                         With Forms.frmAbout
+                             Assert.True(.Visible)
+                             Assert.Contains("OneClick Player", .txtInformation.Text)
+                             Assert.NotNull(.PictureBox1.Image)
+                             .cmdClose.PerformClick()
+                             Assert.False(.Visible)
+                         End With
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Translation_ValueBecomesMainWindowCaption()
+        UiThread.Run(Sub()
+                         Forms.frmMain.mnuTranslation.PerformClick()
+                         With Forms.frmTranslation.gridTranslation
+                             Assert.Equal("frmMain.Text", .Rows(0).Cells(0).Value)
+                             .CurrentCell = .Rows(0).Cells(1)
+                             .BeginEdit(False)
+                             .EditingControl.Text = "Mein Player"
+                             .EndEdit()
+                         End With
+                         Assert.Equal("Mein Player", Forms.frmMain.Text)
+                         Forms.frmTranslation.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlayUrl_Opens()
+        UiThread.Run(Sub()
+                         Forms.frmMain.mnuURL.PerformClick()
+                         Assert.True(Forms.frmURL.Visible)
+                         Assert.Equal("Url abspielen ...", Forms.frmURL.Text)
+                         Forms.frmURL.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClipInfo_Opens()
+        UiThread.Run(Sub()
+                         Forms.frmMain.mnuClipInfo.PerformClick()
+                         Assert.True(Forms.frmClipInfo.Visible)
+                         Forms.frmClipInfo.Close()
+                     End Sub)
+    End Sub
+
+End Class
