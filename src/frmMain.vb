@@ -1,5 +1,21 @@
 Public Class frmMain
 
+    ''' <summary>
+    ''' Sets the texts of Options and Help in the language stored in My.Settings: 0 English,
+    ''' 1 German, the order of the classes in Translation.vb.
+    ''' </summary>
+    Public Sub LoadLanguage()
+        If My.Settings.Language = 1 Then
+            Dim Language As New cls_Ger
+        Else
+            Dim Language As New cls_En
+        End If
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadLanguage()
+    End Sub
+
 #Region "Menü"
 
     Private Sub mnuURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuURL.Click

@@ -25,6 +25,13 @@ Partial Class frmPreferences
         Me.lblRatio = New System.Windows.Forms.Label
         Me.lblDeinterlacing = New System.Windows.Forms.Label
         Me.lblLanguage = New System.Windows.Forms.Label
+        Me.cboSoundOutputDriver = New System.Windows.Forms.ComboBox
+        Me.txtSoundOutputDevice = New System.Windows.Forms.TextBox
+        Me.cboPostprocessing = New System.Windows.Forms.ComboBox
+        Me.cboRatio = New System.Windows.Forms.ComboBox
+        Me.cboDeinterlacing = New System.Windows.Forms.ComboBox
+        Me.cboLanguage = New System.Windows.Forms.ComboBox
+        Me.cmdOK = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'lblSoundOutputDriver
@@ -75,10 +82,72 @@ Partial Class frmPreferences
         Me.lblLanguage.TabIndex = 10
         Me.lblLanguage.Text = "Sprache"
         '
+        'cboSoundOutputDriver
+        '
+        Me.cboSoundOutputDriver.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboSoundOutputDriver.Items.AddRange(New Object() {"DirectSound", "WaveOut"})
+        Me.cboSoundOutputDriver.Location = New System.Drawing.Point(200, 12)
+        Me.cboSoundOutputDriver.Name = "cboSoundOutputDriver"
+        Me.cboSoundOutputDriver.Size = New System.Drawing.Size(170, 21)
+        Me.cboSoundOutputDriver.TabIndex = 1
+        '
+        'txtSoundOutputDevice
+        '
+        Me.txtSoundOutputDevice.Location = New System.Drawing.Point(200, 39)
+        Me.txtSoundOutputDevice.Name = "txtSoundOutputDevice"
+        Me.txtSoundOutputDevice.Size = New System.Drawing.Size(170, 21)
+        Me.txtSoundOutputDevice.TabIndex = 3
+        '
+        'cboPostprocessing
+        '
+        Me.cboPostprocessing.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboPostprocessing.Items.AddRange(New Object() {"Aus", "Ein"})
+        Me.cboPostprocessing.Location = New System.Drawing.Point(200, 66)
+        Me.cboPostprocessing.Name = "cboPostprocessing"
+        Me.cboPostprocessing.Size = New System.Drawing.Size(170, 21)
+        Me.cboPostprocessing.TabIndex = 5
+        '
+        'cboRatio
+        '
+        Me.cboRatio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboRatio.Items.AddRange(New Object() {"Automatisch", "4:3", "16:9"})
+        Me.cboRatio.Location = New System.Drawing.Point(200, 93)
+        Me.cboRatio.Name = "cboRatio"
+        Me.cboRatio.Size = New System.Drawing.Size(170, 21)
+        Me.cboRatio.TabIndex = 7
+        '
+        'cboDeinterlacing
+        '
+        Me.cboDeinterlacing.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboDeinterlacing.Items.AddRange(New Object() {"Aus", "Ein"})
+        Me.cboDeinterlacing.Location = New System.Drawing.Point(200, 120)
+        Me.cboDeinterlacing.Name = "cboDeinterlacing"
+        Me.cboDeinterlacing.Size = New System.Drawing.Size(170, 21)
+        Me.cboDeinterlacing.TabIndex = 9
+        '
+        'cboLanguage
+        '
+        Me.cboLanguage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboLanguage.Items.AddRange(New Object() {"English", "Deutsch"})
+        Me.cboLanguage.Location = New System.Drawing.Point(200, 147)
+        Me.cboLanguage.Name = "cboLanguage"
+        Me.cboLanguage.Size = New System.Drawing.Size(170, 21)
+        Me.cboLanguage.TabIndex = 11
+        '
+        'cmdOK
+        '
+        Me.cmdOK.Location = New System.Drawing.Point(282, 180)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Size = New System.Drawing.Size(88, 26)
+        Me.cmdOK.TabIndex = 12
+        Me.cmdOK.Text = "OK"
+        Me.cmdOK.UseVisualStyleBackColor = True
+        '
         'frmPreferences
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AcceptButton = Me.cmdOK
         Me.ClientSize = New System.Drawing.Size(384, 214)
         Me.Controls.Add(Me.lblSoundOutputDriver)
         Me.Controls.Add(Me.lblsoundOutputDevice)
@@ -86,6 +155,13 @@ Partial Class frmPreferences
         Me.Controls.Add(Me.lblRatio)
         Me.Controls.Add(Me.lblDeinterlacing)
         Me.Controls.Add(Me.lblLanguage)
+        Me.Controls.Add(Me.cboSoundOutputDriver)
+        Me.Controls.Add(Me.txtSoundOutputDevice)
+        Me.Controls.Add(Me.cboPostprocessing)
+        Me.Controls.Add(Me.cboRatio)
+        Me.Controls.Add(Me.cboDeinterlacing)
+        Me.Controls.Add(Me.cboLanguage)
+        Me.Controls.Add(Me.cmdOK)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -102,4 +178,11 @@ Partial Class frmPreferences
     Friend WithEvents lblRatio As System.Windows.Forms.Label
     Friend WithEvents lblDeinterlacing As System.Windows.Forms.Label
     Friend WithEvents lblLanguage As System.Windows.Forms.Label
+    Friend WithEvents cboSoundOutputDriver As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSoundOutputDevice As System.Windows.Forms.TextBox
+    Friend WithEvents cboPostprocessing As System.Windows.Forms.ComboBox
+    Friend WithEvents cboRatio As System.Windows.Forms.ComboBox
+    Friend WithEvents cboDeinterlacing As System.Windows.Forms.ComboBox
+    Friend WithEvents cboLanguage As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
 End Class

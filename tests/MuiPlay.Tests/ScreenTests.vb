@@ -6,29 +6,28 @@ Imports Xunit
 ''' </summary>
 Public Class ScreenTests
 
-    Private Shared ReadOnly Property Forms As Global.MuiPlay.My.MyProject.MyForms
-        Get
-            Return Global.MuiPlay.My.MyProject.Forms
-        End Get
-    End Property
-
     <Fact>
     Public Sub Start_OpensMainWindowAndSavesSettingsWhenItCloses()
         UiThread.Run(Sub()
-                         Dim settings = Global.MuiPlay.My.MySettings.Default
-                         settings.LastVolume = 7UI
-                         settings.Save()
-                         settings.LastVolume = 42UI
+                         Settings.Language = 0UI
+                         Forms.frmMain = Nothing
+                         Forms.frmPreferences = Nothing
+                         Settings.LastVolume = 7UI
+                         Settings.Save()
+                         Settings.LastVolume = 42UI
                          Dim caption As String = Nothing
+                         Dim optionsCaption As String = Nothing
                          UiThread.Later(Sub()
                                             caption = Forms.frmMain.Text
+                                            optionsCaption = Forms.frmPreferences.Text
                                             Forms.frmMain.Close()
                                         End Sub)
                          Global.MuiPlay.My.MyProject.Application.Run(New String() {})
 
                          Assert.Equal("OneClick Player", caption)
-                         settings.Reload()
-                         Assert.Equal(42UI, settings.LastVolume)
+                         Assert.Equal("Options", optionsCaption)
+                         Settings.Reload()
+                         Assert.Equal(42UI, Settings.LastVolume)
                      End Sub)
     End Sub
 

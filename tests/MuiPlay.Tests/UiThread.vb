@@ -8,6 +8,24 @@ Imports System.Threading
 ''' </summary>
 Friend Module UiThread
 
+    ''' <summary>
+    ''' The program's default forms on this thread.
+    ''' </summary>
+    Public ReadOnly Property Forms As Global.MuiPlay.My.MyProject.MyForms
+        Get
+            Return Global.MuiPlay.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The program's My.Settings; first read on this thread, it attaches its save handler here.
+    ''' </summary>
+    Public ReadOnly Property Settings As Global.MuiPlay.My.MySettings
+        Get
+            Return Global.MuiPlay.My.MySettings.Default
+        End Get
+    End Property
+
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private Worker As Thread
 
