@@ -38,6 +38,7 @@ Public Class frmAbout
     End Sub
 
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        GetVersion(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(frmAbout).Assembly.Location), "mplayer.exe"))
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click

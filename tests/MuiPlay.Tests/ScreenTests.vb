@@ -47,11 +47,12 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
-    Public Sub About_ShowsInformationAndSchliessenHidesIt()
+    Public Sub About_ShowsPlayerVersionAndInformationAndSchliessenHidesIt()
         UiThread.Run(Sub()
                          Forms.frmMain.mnuAbout.PerformClick()
                          With Forms.frmAbout
                              Assert.True(.Visible)
+                             Assert.Equal("0.9.0.0", .lblMPlayer.Text)
                              Assert.Contains("OneClick Player", .txtInformation.Text)
                              Assert.NotNull(.PictureBox1.Image)
                              .cmdClose.PerformClick()
