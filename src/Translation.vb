@@ -38,9 +38,9 @@ Public Class cls_Ger
         With frmPreferences
             .Text = "Optionen"
             .lblSoundOutputDriver.Text = "Soundausgabetreiber"
-            .lblsoundOutputDevice.Text = "DirectSound Ausgabegerהt"
+            .lblsoundOutputDevice.Text = "DirectSound Ausgabegerät"
             .lblPostprocessing.Text = "Postprocessing"
-            .lblRatio.Text = "Seitenverhהltniss"
+            .lblRatio.Text = "Seitenverhältniss"
             .lblDeinterlacing.Text = "Deinterlacing"
             .lblLanguage.Text = "Sprache"
         End With

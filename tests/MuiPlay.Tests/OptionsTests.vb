@@ -50,7 +50,7 @@ Public Class OptionsTests
                                        f.cmdOK.PerformClick()
                                    End Sub)
                          Assert.Equal("Optionen", Forms.frmPreferences.Text)
-                         Assert.Equal("Sprache", Forms.frmPreferences.lblLanguage.Text)
+                         Assert.Equal("DirectSound Ausgabegerät", Forms.frmPreferences.lblsoundOutputDevice.Text)
                          Assert.Equal("Hilfe", Forms.frmHelp.Text)
 
                          InOptions(Sub(f)
