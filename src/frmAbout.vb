@@ -13,10 +13,7 @@ Public Class frmAbout
     Private Sub GetVersion(ByVal sFilePath As String)
 
         'Informationen zum MPLAYER auslesen
-        Dim VersionInfo As FileVersionInfo
-
-        VersionInfo = FileVersionInfo.GetVersionInfo(sFilePath)
-        lblMPlayer.Text = VersionInfo.FileVersion.ToString()
+        lblMPlayer.Text = FileVersionInfo.GetVersionInfo(sFilePath).FileVersion
 
     End Sub
 
